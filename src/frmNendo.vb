@@ -1,0 +1,120 @@
+Imports Microsoft.VisualBasic.Compatibility
+Friend Class frmNendo
+
+	'年度の初期処理
+
+	Private Shared m_vb6FormDefInstance As frmNendo
+	Private Shared m_InitializingDefInstance As Boolean
+
+	Private Const mcstrMSGStart As String = "これでよければ、年度をクリックするか、「Y」を打ってしてください．" & vbCrLf & "矢印ボタンで年度を指定してください"
+	Private Const mcstrMSGNext As String = "この年度でよければ「OK」ボタンを選択してください"
+	Private Const mcstrMSGCancel As String = "この処理を中止します"
+	Private Const mclngMonthStart As Short = 4
+	Private Const mclngDayStart As Short = 1
+	Private Const mclngYearOffset As Short = 0
+
+	Private mstrNendo As String
+
+	Public Sub New()
+		MyBase.New()
+		If m_vb6FormDefInstance Is Nothing Then
+			If m_InitializingDefInstance Then
+				m_vb6FormDefInstance = Me
+			Else
+				Try
+					' Otherwise only the startup form's type becomes the default instance;
+					' reflection errors are ignored.
+					If System.Reflection.Assembly.GetExecutingAssembly.EntryPoint.DeclaringType Is Me.GetType Then
+						m_vb6FormDefInstance = Me
+					End If
+				Catch
+				End Try
+			End If
+		End If
+		InitializeComponent()
+	End Sub
+
+	''' <summary>
+	''' Creates a new default instance when none exists or the last one was disposed; the flag makes
+	''' the constructor register that instance.
+	''' </summary>
+	Public Shared Property DefInstance() As frmNendo
+		Get
+			If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+				m_InitializingDefInstance = True
+				m_vb6FormDefInstance = New frmNendo()
+				m_InitializingDefInstance = False
+			End If
+			DefInstance = m_vb6FormDefInstance
+		End Get
+		Set(ByVal Value As frmNendo)
+			m_vb6FormDefInstance = Value
+		End Set
+	End Property
+
+	Private Sub cmdEnd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnd.Click
+		Me.Close()
+	End Sub
+
+	Private Sub cmdEnd_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnd.Enter
+		lblMSG.Text = mcstrMSGCancel
+	End Sub
+	Private Sub cmdEnd_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles cmdEnd.MouseMove
+		Dim Button As Short = eventArgs.Button \ &H100000
+		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
+		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
+		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
+
+		cmdEnd.Focus()
+
+		lblMSG.Text = mcstrMSGCancel
+	End Sub
+
+	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
+        Dim objFrmNendo As New Form1
+        '== 年度の確認 ==
+        '== 値を保存 ==
+        Dim iKIZIMatch As Integer
+        Dim mstrNendoCaption As String
+        ' The global is set before the prompt, so it keeps the spinner text even when the answer
+        ' is No. The spinner allows only 1900–3000.
+        gstrNendo = updNendo.Text
+        iKIZIMatch = MsgBox(gstrNendo & "年度の" & mstrNendoCaption & "に関する処理でよいですか", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "処理年度の確認")
+        If iKIZIMatch = MsgBoxResult.Yes Then
+            Me.Close()
+            objFrmNendo.Show()
+        End If
+	End Sub
+
+	Private Sub frmNendo_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+        ' Runs on every activation, including the return from the confirmation prompt, so each
+        ' time the spinner goes back to 2005, OK is hidden and the opening message is shown again.
+        mstrNendo = "2005"
+        updNendo.Text = mstrNendo
+        cmdOK.Visible = False
+		lblMSG.Text = mcstrMSGStart
+	End Sub
+
+	Private Sub lblMSG_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblMSG.Click
+		' OK appears only after the label or the spinner is clicked.
+		cmdOK.Visible = True
+		lblMSG.Text = mcstrMSGNext
+	End Sub
+	Private Sub updNendo_Change()
+		cmdOK.Visible = True
+		lblMSG.Text = mcstrMSGNext
+	End Sub
+	Private Sub updNendo_GotFocus()
+		lblMSG.Text = mcstrMSGStart
+	End Sub
+
+	Private Sub updNendo_MouseMoveEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxMSComCtl2.DUpDownEvents_MouseMoveEvent)
+        updNendo.Focus()
+		lblMSG.Text = mcstrMSGStart
+	End Sub
+
+    Private Sub updNendo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updNendo.Click
+        cmdOK.Visible = True
+    End Sub
+
+End Class
