@@ -100,15 +100,15 @@ Friend Class frmNendo
 		cmdOK.Visible = True
 		lblMSG.Text = mcstrMSGNext
 	End Sub
-	Private Sub updNendo_Change()
+	Private Sub updNendo_Change() Handles updNendo.ValueChanged
 		cmdOK.Visible = True
 		lblMSG.Text = mcstrMSGNext
 	End Sub
-	Private Sub updNendo_GotFocus()
+	Private Sub updNendo_GotFocus() Handles updNendo.GotFocus
 		lblMSG.Text = mcstrMSGStart
 	End Sub
 
-	Private Sub updNendo_MouseMoveEvent(ByVal eventSender As System.Object, ByVal eventArgs As AxMSComCtl2.DUpDownEvents_MouseMoveEvent)
+	Private Sub updNendo_MouseMoveEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles updNendo.MouseMove
         updNendo.Focus()
 		lblMSG.Text = mcstrMSGStart
 	End Sub
