@@ -54,6 +54,8 @@ Friend Class frmNendo
 
 	Private Sub cmdEnd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnd.Click
 		Me.Close()
+		' The log-in window is only hidden; closing it, the startup form, ends Application.Run.
+		frmLogin.DefInstance.Close()
 	End Sub
 
 	Private Sub cmdEnd_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEnd.Enter

@@ -45,4 +45,10 @@ Public Class NendoTests
 		Assert.True(Run(ToYearWindow(Sub() ChooseYear("Yes"), Sub() Application.OpenForms.OfType(Of Form1).Single().Close())))
 	End Sub
 
+	<Fact>
+	Sub StopClosesBothWindows()
+		Assert.True(Run(ToYearWindow(Sub() frmNendo.DefInstance.cmdEnd.PerformClick())))
+		Assert.Empty(Application.OpenForms)
+	End Sub
+
 End Class
