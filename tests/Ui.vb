@@ -14,7 +14,9 @@ Friend Module Ui
 		Dim failure As Exception = Nothing, stepsDone As Integer, stillRunning As Boolean
 		Answered.Clear()
 		Dim ui As New Threading.Thread(Sub()
-			frmLogin.DefInstance = Nothing ' as at a fresh start, so that the window Main makes is the default instance
+			' As at a fresh start, so that the window Main makes is the default instance.
+			frmLogin.DefInstance = Nothing
+			frmNendo.DefInstance = Nothing
 			Dim stepper As New Timer With {.Interval = 500}, answerer As New Timer With {.Interval = 200}
 			AddHandler answerer.Tick, AddressOf Answer
 			AddHandler stepper.Tick, Sub()
