@@ -4,9 +4,14 @@ Option Explicit On
 Module InitD
 
 	''' <summary>
-	''' Compared exactly with the password box text on OK.
+	''' The Password setting of the program's .config file, compared exactly with the password box text on OK.
 	''' </summary>
-	Public Const gcstrPassword As String = "gi"
+	Public ReadOnly Property gcstrPassword() As String
+		Get
+			gcstrPassword = System.Configuration.ConfigurationManager.AppSettings("Password")
+			If gcstrPassword Is Nothing Then Throw New System.Configuration.ConfigurationErrorsException("The Password setting is missing from the program's .config file.")
+		End Get
+	End Property
 
 	''' <summary>
 	''' Set on login to at most the name's first ten characters.

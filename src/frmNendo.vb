@@ -89,8 +89,9 @@ Friend Class frmNendo
 	End Sub
 
 	Private Sub frmNendo_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
-        ' Runs on every activation, including the return from the confirmation prompt, so each
-        ' time the spinner goes back to 2005, OK is hidden and the opening message is shown again.
+        ' Sets the window up at its first activation only; later ones, such as the return from the
+        ' confirmation prompt, keep the chosen year, OK and the message.
+        If mstrNendo <> "" Then Exit Sub
         mstrNendo = "2005"
         updNendo.Text = mstrNendo
         cmdOK.Visible = False

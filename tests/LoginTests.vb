@@ -11,6 +11,26 @@ Public Class LoginTests
 		End Sub))
 	End Sub
 
+	''' <summary>The program runs in a domain of its own with a changed .config file, as Mono reads one only once a domain.</summary>
+	<Fact>
+	Sub PasswordIsReadFromTheConfigFile()
+		Dim file As String = IO.Path.GetTempFileName()
+		IO.File.WriteAllText(file, IO.File.ReadAllText(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Replace("value=""" & gcstrPassword & """", "value=""changed"""))
+		Dim changed As AppDomain = AppDomain.CreateDomain("changed", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = file})
+		Try
+			changed.DoCallBack(AddressOf LogInWithTheChangedPassword)
+			Assert.True(changed.GetData("opened"))
+		Finally
+			AppDomain.Unload(changed)
+			IO.File.Delete(file)
+		End Try
+	End Sub
+
+	Private Shared Sub LogInWithTheChangedPassword()
+		Reply = "OK"
+		Run(LogIn("ABCDEF", "changed"), Sub() AppDomain.CurrentDomain.SetData("opened", frmNendo.DefInstance.Visible))
+	End Sub
+
 	<Fact>
 	Sub ShortNameIsRefusedAndEmptied()
 		Reply = "OK"
