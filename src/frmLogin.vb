@@ -4,7 +4,7 @@ Friend Class frmLogin
 	Inherits System.Windows.Forms.Form
 
     Private Const mcstrCaption As String = "使用者の登録"
-    Private Const mctrMSGFirst As String = "あなたの名前を入力してください"
+    Private Const mcstrMSGFirst As String = "あなたの名前を入力してください"
     Private Const mcstrMSGSecond As String = "パスワードを入力してください"
     Private Const mcstrMSGThird As String = "｢OK｣ボタンか｢キャンセル｣ボタンを選択してください"
     Private Const mcstrMSGCancel As String = "本プログラムを終了します"
@@ -98,7 +98,7 @@ Friend Class frmLogin
 
     Private Sub frmLogin_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
-        lblMSG.Text = mctrMSGFirst
+        lblMSG.Text = mcstrMSGFirst
 
     End Sub
 
@@ -139,7 +139,7 @@ Friend Class frmLogin
 
     Private Sub txtUserName_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtUserName.Enter
 
-        lblMSG.Text = mctrMSGFirst
+        lblMSG.Text = mcstrMSGFirst
     End Sub
 
 #Region "Upgrade Support "

@@ -73,18 +73,18 @@ Friend Class frmNendo
 	End Sub
 
 	Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        Dim objFrmNendo As New Form1
+        Dim objForm1 As New Form1
         '== 年度の確認 ==
         '== 値を保存 ==
-        Dim iKIZIMatch As Integer
-        Dim mstrNendoCaption As String
+        Dim iAnswer As Integer
+        Dim strNendoCaption As String
         ' The global is set before the prompt, so it keeps the spinner text even when the answer
         ' is No. The spinner allows only 1900–3000.
         gstrNendo = updNendo.Text
-        iKIZIMatch = MsgBox(gstrNendo & "年度の" & mstrNendoCaption & "に関する処理でよいですか", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "処理年度の確認")
-        If iKIZIMatch = MsgBoxResult.Yes Then
+        iAnswer = MsgBox(gstrNendo & "年度の" & strNendoCaption & "に関する処理でよいですか", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "処理年度の確認")
+        If iAnswer = MsgBoxResult.Yes Then
             Me.Close()
-            objFrmNendo.Show()
+            objForm1.Show()
         End If
 	End Sub
 
@@ -111,7 +111,7 @@ Friend Class frmNendo
 		lblMSG.Text = mcstrMSGStart
 	End Sub
 
-	Private Sub updNendo_MouseMoveEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles updNendo.MouseMove
+	Private Sub updNendo_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles updNendo.MouseMove
         updNendo.Focus()
 		lblMSG.Text = mcstrMSGStart
 	End Sub
