@@ -142,7 +142,7 @@ Partial Class frmLogin
         Me.lblMSG.BackColor = System.Drawing.Color.White
         Me.lblMSG.Text = "Label1"
         Me.lblMSG.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblMSG.ForeColor = System.Drawing.Color.FromARGB(CType(0, Integer), CType(0, Integer), CType(192, Integer))
+        Me.lblMSG.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblMSG.Size = New System.Drawing.Size(145, 53)
         Me.lblMSG.Location = New System.Drawing.Point(8, 72)
         Me.lblMSG.TabIndex = 6

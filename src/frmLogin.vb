@@ -51,19 +51,10 @@ Friend Class frmLogin
 
     End Sub
 
-    Private Sub cmdCancel_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles cmdCancel.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsY(eventArgs.Y)
-    End Sub
-
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        Dim UserLen As String
-        UserLen = txtUserName.Text
 
         '----- ﾕｰｻﾞｰ名は４文字以上 -----
-        If Len(UserLen) < 4 Then
+        If Len(txtUserName.Text) < 4 Then
             MsgBox("使用者名には4文字以上入力してください", MsgBoxStyle.Exclamation, mcstrCaption)
             With txtUserName
                 .Text = ""
@@ -76,7 +67,7 @@ Friend Class frmLogin
 
             ' Keeps at most ten characters: a 14-character name is stored as its first 10, a
             ' 6-character name whole.
-            gstrUsername = Microsoft.VisualBasic.Left(UserLen, 10)
+            gstrUsername = Microsoft.VisualBasic.Left(txtUserName.Text, 10)
 
             frmNendo.DefInstance.Show()
             ' Hide rather than Close, because Application.Run ends the program when this startup

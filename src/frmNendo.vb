@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.Compatibility
 Friend Class frmNendo
 
 	'年度の初期処理
@@ -62,11 +61,6 @@ Friend Class frmNendo
 		lblMSG.Text = mcstrMSGCancel
 	End Sub
 	Private Sub cmdEnd_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles cmdEnd.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-		Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-		Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
-
 		cmdEnd.Focus()
 
 		lblMSG.Text = mcstrMSGCancel

@@ -3,24 +3,6 @@
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 
-	Public Module Twips
-
-		Private Const TwipsPerInch As Double = 1440
-
-		Public Function PixelsToTwipsX(ByVal X As Double) As Double
-			Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
-				Return X * TwipsPerInch / g.DpiX
-			End Using
-		End Function
-
-		Public Function PixelsToTwipsY(ByVal Y As Double) As Double
-			Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
-				Return Y * TwipsPerInch / g.DpiY
-			End Using
-		End Function
-
-	End Module
-
 	''' <summary>
 	''' A component in its form's container that keeps each label of a VB6 control array under its index.
 	''' </summary>
